@@ -18,6 +18,11 @@ Module device_mod
     ''' make up the image.
     ''' </summary>
     Public dataArraySize As UInt32
+    ''' <summary>
+    ''' Set to 1 by GetDataPosition when a key is not in the text. ShowDataString clears it before a
+    ''' pass and shows "Data error!" when it is set after the pass.
+    ''' </summary>
+    Public dataError As Byte
 
     ''' <summary>
     ''' Convert AVR device EEPROM data to string format.
@@ -977,4 +982,59 @@ Module device_mod
         'size of data
         dataArraySize = 141
     End Sub
+
+    ''' <summary>
+    ''' Two hex digits as they come from the unit, as a number from 0 to 255: "7D" gives 125.
+    ''' </summary>
+    Public Function ConvertStrToDec(ByVal hexString As String) As Integer
+        ConvertStrToDec = Convert.ToByte(hexString, 16)
+    End Function
+
+    ''' <summary>
+    ''' Four hex digits holding a sixteen-bit value low byte first: "7D00" gives 125.
+    ''' </summary>
+    Public Function Convert16StrToDec(ByVal hexString As String) As Integer
+        Convert16StrToDec = ConvertStrToDec(hexString.Substring(0, 2)) + 256 * ConvertStrToDec(hexString.Substring(2, 2))
+    End Function
+
+    ''' <summary>
+    ''' Two hex digits holding a signed byte in two's complement: "F1" gives -15.
+    ''' </summary>
+    Public Function ConvertStrToSignedDec(ByVal hexString As String) As Integer
+        ConvertStrToSignedDec = Convert.ToSByte(hexString, 16)
+    End Function
+
+    ''' <summary>
+    ''' Where the value number position (counting from 0) begins on the line of the keyed text that
+    ''' starts with key. A key that is not in the text sets dataError to 1 and gives 0.
+    ''' </summary>
+    Public Function GetDataPosition(ByVal dataString As String, ByVal key As String, ByVal position As Integer) As UInt32
+        Dim dataPos As Integer
+
+        ' The key must start a line, so that it is not found inside another line.
+        dataPos = (vbLf & dataString).IndexOf(vbLf & key)
+        If dataPos < 0 Then
+            dataError = 1
+            Return 0
+        End If
+
+        ' The first value follows the key and one space; each later value follows the next space.
+        dataPos = dataPos + key.Length + 1
+        Do While position > 0
+            dataPos = dataString.IndexOf(" "c, dataPos) + 1
+            position = position - 1
+        Loop
+        GetDataPosition = dataPos
+    End Function
+
+    ''' <summary>
+    ''' How many characters the value at dataPos has, up to the next space or the line's end.
+    ''' </summary>
+    Public Function GetDataLength(ByVal dataString As String, ByVal dataPos As UInt32) As UInt32
+        Dim dataEnd As Integer
+
+        dataEnd = dataString.IndexOfAny(New Char() {" "c, ControlChars.Cr, ControlChars.Lf}, dataPos)
+        If dataEnd < 0 Then dataEnd = dataString.Length
+        GetDataLength = dataEnd - dataPos
+    End Function
 End Module
