@@ -57,11 +57,17 @@ static size_t read_bytes(const char *text, unsigned char *bytes, size_t size)
     return n;
 }
 
+/* The device file opened in mode, or NULL when there is none (no unit). */
+static FILE *device_file(const char *mode)
+{
+    const char *path = getenv("FTD2XX_DEVICE");
+    return path ? fopen(path, mode) : NULL;
+}
+
 /* Reads the device file; returns 0 when there is none. */
 static int load(device *d)
 {
-    const char *path = getenv("FTD2XX_DEVICE");
-    FILE *f = path ? fopen(path, "r") : NULL;
+    FILE *f = device_file("r");
     char line[8192];
     size_t other = 0;
     if (!f)
@@ -90,7 +96,7 @@ static int load(device *d)
 
 static void save(const device *d)
 {
-    FILE *f = fopen(getenv("FTD2XX_DEVICE"), "w");
+    FILE *f = device_file("w");
     size_t i;
     if (!f)
         return;
@@ -168,13 +174,9 @@ static int valid(void *handle)
 
 FT_STATUS FT_Open(int device_number, void **handle)
 {
-    const char *path = getenv("FTD2XX_DEVICE");
-    FILE *f = path ? fopen(path, "r") : NULL;
-    if (!f || device_number != 0) {
-        if (f)
-            fclose(f);
+    FILE *f = device_number == 0 ? device_file("r") : NULL;
+    if (!f)
         return FT_DEVICE_NOT_FOUND;
-    }
     fclose(f);
     memset(&unit, 0, sizeof unit);
     unit.open = 1;
@@ -214,7 +216,7 @@ FT_STATUS FT_Write(void *handle, const char *buffer, unsigned size, unsigned *wr
     if (!valid(handle))
         return FT_INVALID_HANDLE;
     for (i = 0; i < size; i++) {
-        if (unit.command_length == 0 && !strchr("ARWV", buffer[i]))
+        if (unit.command_length == 0 && !memchr("ARWV", buffer[i], 4))
             continue;           /* not the start of a command */
         unit.command[unit.command_length++] = buffer[i];
         if (unit.command_length == command_size(unit.command[0])) {
