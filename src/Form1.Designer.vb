@@ -769,7 +769,7 @@ Partial Class Form1
         '
         Me.PowerJet1OnRpm.Increment = New Decimal(New Integer() {100, 0, 0, 0})
         Me.PowerJet1OnRpm.Location = New System.Drawing.Point(352, 260)
-        Me.PowerJet1OnRpm.Maximum = New Decimal(New Integer() {12700, 0, 0, 0})
+        Me.PowerJet1OnRpm.Maximum = New Decimal(New Integer() {25500, 0, 0, 0})
         Me.PowerJet1OnRpm.Name = "PowerJet1OnRpm"
         Me.PowerJet1OnRpm.Size = New System.Drawing.Size(70, 20)
         Me.PowerJet1OnRpm.TabIndex = 60
@@ -778,7 +778,7 @@ Partial Class Form1
         '
         Me.PowerJet1OffRpm.Increment = New Decimal(New Integer() {100, 0, 0, 0})
         Me.PowerJet1OffRpm.Location = New System.Drawing.Point(352, 286)
-        Me.PowerJet1OffRpm.Maximum = New Decimal(New Integer() {12700, 0, 0, 0})
+        Me.PowerJet1OffRpm.Maximum = New Decimal(New Integer() {25500, 0, 0, 0})
         Me.PowerJet1OffRpm.Name = "PowerJet1OffRpm"
         Me.PowerJet1OffRpm.Size = New System.Drawing.Size(70, 20)
         Me.PowerJet1OffRpm.TabIndex = 61

@@ -186,9 +186,9 @@ Module device_mod
         StringOut = StringOut & "16: " & StringTemp0 & " <advance 3>" & vbNewLine
 
         'power jet
-        StringTemp0 = ConvertStrToSignedDec(StringIn.Substring(250, 2)) * 100
+        StringTemp0 = ConvertStrToDec(StringIn.Substring(250, 2)) * 100
         ' The on and off values come from bytes 127 and 128, each multiplied by 100.
-        StringTemp1 = ConvertStrToSignedDec(StringIn.Substring(252, 2)) * 100
+        StringTemp1 = ConvertStrToDec(StringIn.Substring(252, 2)) * 100
         StringOut = StringOut & "17: " & StringTemp0 & " " & StringTemp1 & " <power jet>" & vbNewLine
 
         'invert polarity

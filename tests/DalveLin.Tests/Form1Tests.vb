@@ -32,7 +32,7 @@ Public Class Form1Tests
         Assert.Equal(31.5D, form.Ign2Tps3Angle12.Value)
         Assert.Equal(1000D, form.Ign1Tps3Rpm1.Value)
         Assert.Equal(-1.5D, form.Advance1.Value)
-        Assert.Equal(10000D, form.PowerJet1OffRpm.Value)
+        Assert.Equal(15000D, form.PowerJet1OffRpm.Value)
         Assert.True(form.SmartShift.Checked)
         Assert.False(form.SoftLaunchRevLimit.Checked)
         Assert.Equal(1, form.ChangeIgnMapComboBox.SelectedIndex)

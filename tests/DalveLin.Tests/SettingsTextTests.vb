@@ -29,7 +29,7 @@ Public Class SettingsTextTests
         Assert.Contains(vbNewLine & "0b: 15 16.5 18 19.5 21 22.5 24 25.5 27 28.5 30 31.5 <ign angle #2>" & vbNewLine, text)
         Assert.Contains(vbNewLine & "0c: 1000 2000 3000 4000 5000 6000 7000 8000 9000 10000 11000 12000 <ign rev #1>" & vbNewLine, text)
         Assert.Contains(vbNewLine & "14: -1.5 <advance 1>" & vbNewLine, text)
-        Assert.Contains(vbNewLine & "17: 6000 10000 <power jet>" & vbNewLine, text)
+        Assert.Contains(vbNewLine & "17: 6000 15000 <power jet>" & vbNewLine, text)
         Assert.EndsWith(vbNewLine & "23: 3 <gear out>" & vbNewLine, text)
 
         ConvertAvrStringToEepData(text)
