@@ -158,7 +158,7 @@ errCom:
             QuickShiftIn.BackColor = Color.Black
         End If
 
-        If ExitButton = 1 Then GoTo Com_Err
+        If ExitButton = 1 Then GoTo Com_Close
         Timer1.Enabled = True
         Exit Sub
 
@@ -166,6 +166,7 @@ Com_Err:
         err = err + 1
         If err < 10 Then GoTo errCom
 
+Com_Close:
         Timer1.Enabled = False
         Form1.Enabled = True
         Form1.Timer1.Enabled = True                         'Re-enable Timer1 in Form1
