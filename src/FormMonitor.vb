@@ -11,7 +11,7 @@ Public Class FormMonitor
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim retStr As String
         Dim err As Byte
-        Dim rpm As Decimal
+        Dim angle As Decimal
         Dim temp As String
 
         err = 0
@@ -38,8 +38,8 @@ errCom:
         retStr = retStr & Avr_ReadData()
         If comErr = 1 Then GoTo Com_Err
         ' The advance arrives in tenths of a degree: 125 shows as 12.5.
-        rpm = Convert16StrToDec(retStr) / 10
-        LabelIgnAngle.Text = Format(rpm, "0.0")
+        angle = Convert16StrToDec(retStr) / 10
+        LabelIgnAngle.Text = Format(angle, "0.0")
 
 
         retStr = Avr_ReadData()
@@ -200,7 +200,7 @@ Com_Close:
     End Sub
 
 
-    Private Sub Label13_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LabelGSO.Click
+    Private Sub LabelGSO_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LabelGSO.Click
 
     End Sub
 End Class
