@@ -738,7 +738,7 @@ Module device_mod
         ' dataArraySize to 141. Bytes past 140 keep what they held before. Text converts to a byte
         ' by Visual Basic rules: a result outside 0 to 255 throws OverflowException, and fractions
         ' round to the nearest whole number with halves to even.
-        Dim count As Integer
+        Dim tenths As Integer
         Dim dataPos As UInt32
         Dim dataLength As UInt32
 
@@ -756,11 +756,11 @@ Module device_mod
         ' Angle text is scaled to tenths and stored in two bytes, low byte first. 12.5 gives 125,
         ' so byte 2 is 125 and byte 3 is 0. 300 gives 3000, stored as 184 and 11. The rounding to
         ' Integer happens here, so 12.56 becomes 126.
-        count = dataString.Substring(dataPos, dataLength) * 10 '*10
-        dataArray(2) = count And &HFF
+        tenths = dataString.Substring(dataPos, dataLength) * 10 '*10
+        dataArray(2) = tenths And &HFF
         ' Both masks keep only the low 16 bits, so a negative angle is stored as its
         ' two's-complement pair: -1.5 gives -15, stored as 241 and 255.
-        dataArray(3) = (count And &HFF00) >> 8
+        dataArray(3) = (tenths And &HFF00) >> 8
 
         ''rev limit
         dataPos = GetDataPosition(dataString, "06:", 0)
@@ -799,11 +799,11 @@ Module device_mod
         Do
             dataPos = GetDataPosition(dataString, "0a:", tps3Count)
             dataLength = GetDataLength(dataString, dataPos)
-            count = dataString.Substring(dataPos, dataLength) * 10
+            tenths = dataString.Substring(dataPos, dataLength) * 10
             ' Map 1 fills bytes 32 to 55, with entry n at 32 + 2n (low byte) and 33 + 2n (high
             ' byte). Entry 11 ends at 55, just before map 2 starts at 56.
-            dataArray(32 + (2 * tps3Count)) = count And &HFF
-            dataArray(33 + (2 * tps3Count)) = (count And &HFF00) >> 8
+            dataArray(32 + (2 * tps3Count)) = tenths And &HFF
+            dataArray(33 + (2 * tps3Count)) = (tenths And &HFF00) >> 8
             tps3Count = tps3Count + 1
         Loop While tps3Count <= 11
 
@@ -812,10 +812,10 @@ Module device_mod
         Do
             dataPos = GetDataPosition(dataString, "0b:", tps3Count)
             dataLength = GetDataLength(dataString, dataPos)
-            count = dataString.Substring(dataPos, dataLength) * 10
+            tenths = dataString.Substring(dataPos, dataLength) * 10
             ' Map 2 fills bytes 56 to 79 and ends just before the fixed rev table at 80.
-            dataArray(56 + (2 * tps3Count)) = count And &HFF
-            dataArray(57 + (2 * tps3Count)) = (count And &HFF00) >> 8
+            dataArray(56 + (2 * tps3Count)) = tenths And &HFF
+            dataArray(57 + (2 * tps3Count)) = (tenths And &HFF00) >> 8
             tps3Count = tps3Count + 1
         Loop While tps3Count <= 11
 
@@ -886,26 +886,26 @@ Module device_mod
         ' The mask keeps a negative advance as one two's-complement byte: -1.5 gives -15, stored
         ' as 241, and 2.5 gives 25. Without the mask a negative value would throw
         ' OverflowException on assignment to the byte.
-        count = dataString.Substring(dataPos, dataLength) * 10 And &HFF
-        dataArray(123) = count
+        tenths = dataString.Substring(dataPos, dataLength) * 10 And &HFF
+        dataArray(123) = tenths
 
         ''advance 1
         dataPos = GetDataPosition(dataString, "14:", 0)
         dataLength = GetDataLength(dataString, dataPos)
-        count = dataString.Substring(dataPos, dataLength) * 10 And &HFF
-        dataArray(124) = count
+        tenths = dataString.Substring(dataPos, dataLength) * 10 And &HFF
+        dataArray(124) = tenths
 
         ''advance 2
         dataPos = GetDataPosition(dataString, "15:", 0)
         dataLength = GetDataLength(dataString, dataPos)
-        count = dataString.Substring(dataPos, dataLength) * 10 And &HFF
-        dataArray(125) = count
+        tenths = dataString.Substring(dataPos, dataLength) * 10 And &HFF
+        dataArray(125) = tenths
 
         ''advance 3
         dataPos = GetDataPosition(dataString, "16:", 0)
         dataLength = GetDataLength(dataString, dataPos)
-        count = dataString.Substring(dataPos, dataLength) * 10 And &HFF
-        dataArray(126) = count
+        tenths = dataString.Substring(dataPos, dataLength) * 10 And &HFF
+        dataArray(126) = tenths
 
         ''jet1 on/off 'div 100
         dataPos = GetDataPosition(dataString, "17:", 0)
